@@ -10,11 +10,15 @@ Public Class Form1
         Dim AppList As New List(Of AppInfo)
 
         ' Check for each app in the registry
-        For Each item In Registry.LocalMachine.OpenSubKey(UninstallRoot).GetSubKeyNames
-            ' Add the item to our list
-            AppList.Add(New AppInfo With {.Name = Registry.LocalMachine.OpenSubKey(UninstallRoot & item & "\").GetValue("DisplayName"),
-                                            .UnInstallPath = Registry.LocalMachine.OpenSubKey(UninstallRoot & item & "\").GetValue("UninstallString")})
-        Next
+        Using Root = Registry.LocalMachine.OpenSubKey(UninstallRoot)
+            For Each item In Root.GetSubKeyNames
+                ' Add the item to our list
+                Using Entry = Root.OpenSubKey(item)
+                    AppList.Add(New AppInfo With {.Name = Entry.GetValue("DisplayName"),
+                                                    .UnInstallPath = Entry.GetValue("UninstallString")})
+                End Using
+            Next
+        End Using
 
         Return AppList
     End Function
@@ -30,21 +34,22 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Grab our system info
-        Dim SystemInfo As New Process
-        With SystemInfo.StartInfo
-            .FileName = "systeminfo.exe"
-            ' Shell execute must be off for standard output to be redirected.
-            .UseShellExecute = False
-            .CreateNoWindow = True
-            .RedirectStandardOutput = True
-        End With
+        Using SystemInfo As New Process
+            With SystemInfo.StartInfo
+                .FileName = "systeminfo.exe"
+                ' Shell execute must be off for standard output to be redirected.
+                .UseShellExecute = False
+                .CreateNoWindow = True
+                .RedirectStandardOutput = True
+            End With
 
        
-        SystemInfo.Start()
-        Dim stdOut As IO.StreamReader = SystemInfo.StandardOutput
-        ' ReadToEnd blocks until systeminfo closes its output, so the form does not appear until
-        ' the report is finished.
-        TextBox1.Text = stdOut.ReadToEnd()
+            SystemInfo.Start()
+            Dim stdOut As IO.StreamReader = SystemInfo.StandardOutput
+            ' ReadToEnd blocks until systeminfo closes its output, so the form does not appear until
+            ' the report is finished.
+            TextBox1.Text = stdOut.ReadToEnd()
+        End Using
 
         ' Picks lines by fixed position in the systeminfo report, so output with fewer than 24
         ' lines throws here, and a different line order shows the wrong facts.
