@@ -45,10 +45,11 @@ Public Class Form1
 
        
             SystemInfo.Start()
-            Dim stdOut As IO.StreamReader = SystemInfo.StandardOutput
-            ' ReadToEnd blocks until systeminfo closes its output, so the form does not appear until
-            ' the report is finished.
-            TextBox1.Text = stdOut.ReadToEnd()
+            Using stdOut As IO.StreamReader = SystemInfo.StandardOutput
+                ' ReadToEnd blocks until systeminfo closes its output, so the form does not appear until
+                ' the report is finished.
+                TextBox1.Text = stdOut.ReadToEnd()
+            End Using
         End Using
 
         ' Picks lines by fixed position in the systeminfo report, so output with fewer than 24
