@@ -26,7 +26,7 @@ Partial Class Form1
         Me.OS1 = New System.Windows.Forms.Panel
         Me.OS = New System.Windows.Forms.Label
         Me.TextBox1 = New System.Windows.Forms.TextBox
-        Me.aa0 = New System.Windows.Forms.Panel
+        Me.Other1 = New System.Windows.Forms.Panel
         Me.Other = New System.Windows.Forms.Label
         Me.Installed1 = New System.Windows.Forms.ListView
         Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader
@@ -37,7 +37,7 @@ Partial Class Form1
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.OS1.SuspendLayout()
-        Me.aa0.SuspendLayout()
+        Me.Other1.SuspendLayout()
         Me.Container.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
@@ -79,17 +79,17 @@ Partial Class Form1
         Me.TextBox1.TabIndex = 0
         Me.TextBox1.Visible = False
         '
-        'aa0
+        'Other1
         '
-        Me.aa0.AutoScroll = True
-        Me.aa0.BackColor = System.Drawing.Color.White
-        Me.aa0.Controls.Add(Me.Other)
-        Me.aa0.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.aa0.Location = New System.Drawing.Point(3, 22)
-        Me.aa0.Margin = New System.Windows.Forms.Padding(4)
-        Me.aa0.Name = "aa0"
-        Me.aa0.Size = New System.Drawing.Size(506, 163)
-        Me.aa0.TabIndex = 6
+        Me.Other1.AutoScroll = True
+        Me.Other1.BackColor = System.Drawing.Color.White
+        Me.Other1.Controls.Add(Me.Other)
+        Me.Other1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Other1.Location = New System.Drawing.Point(3, 22)
+        Me.Other1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Other1.Name = "Other1"
+        Me.Other1.Size = New System.Drawing.Size(506, 163)
+        Me.Other1.TabIndex = 6
         '
         'Other
         '
@@ -141,7 +141,7 @@ Partial Class Form1
         'GroupBox4
         '
         Me.GroupBox4.BackColor = System.Drawing.Color.White
-        Me.GroupBox4.Controls.Add(Me.aa0)
+        Me.GroupBox4.Controls.Add(Me.Other1)
         Me.GroupBox4.Location = New System.Drawing.Point(13, 400)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(512, 188)
@@ -204,8 +204,8 @@ Partial Class Form1
         Me.Text = "High Info"
         Me.OS1.ResumeLayout(False)
         Me.OS1.PerformLayout()
-        Me.aa0.ResumeLayout(False)
-        Me.aa0.PerformLayout()
+        Me.Other1.ResumeLayout(False)
+        Me.Other1.PerformLayout()
         Me.Container.ResumeLayout(False)
         Me.GroupBox4.ResumeLayout(False)
         Me.GroupBox3.ResumeLayout(False)
@@ -219,7 +219,7 @@ Partial Class Form1
     Friend WithEvents OS As System.Windows.Forms.Label
     Friend WithEvents Other As System.Windows.Forms.Label
     Friend WithEvents Installed1 As System.Windows.Forms.ListView
-    Friend WithEvents aa0 As System.Windows.Forms.Panel
+    Friend WithEvents Other1 As System.Windows.Forms.Panel
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
     Friend WithEvents Container As System.Windows.Forms.Panel
