@@ -54,10 +54,8 @@ Public Class Form1
 
         ' Picks lines by fixed position in the systeminfo report, so output with fewer than 24
         ' lines throws here, and a different line order shows the wrong facts.
-        Dim OSinfo As String = TextBox1.Lines(2) & vbCrLf & vbCrLf & TextBox1.Lines(3) & vbCrLf & vbCrLf & TextBox1.Lines(4) & vbCrLf & vbCrLf & TextBox1.Lines(5) & vbCrLf & vbCrLf & TextBox1.Lines(6) & vbCrLf & vbCrLf & TextBox1.Lines(10) & vbCrLf & vbCrLf & TextBox1.Lines(18)
-        OS.Text = OSinfo
-        Dim OtherInfo = TextBox1.Lines(1) & vbCrLf & vbCrLf & TextBox1.Lines(23) & vbCrLf & vbCrLf & TextBox1.Lines(7) & vbCrLf & vbCrLf & TextBox1.Lines(9) & vbCrLf & vbCrLf & TextBox1.Lines(11) & vbCrLf & vbCrLf & TextBox1.Lines(13) & vbCrLf & vbCrLf & TextBox1.Lines(15)
-        Other.Text = OtherInfo
+        OS.Text = TextBox1.Lines(2) & vbCrLf & vbCrLf & TextBox1.Lines(3) & vbCrLf & vbCrLf & TextBox1.Lines(4) & vbCrLf & vbCrLf & TextBox1.Lines(5) & vbCrLf & vbCrLf & TextBox1.Lines(6) & vbCrLf & vbCrLf & TextBox1.Lines(10) & vbCrLf & vbCrLf & TextBox1.Lines(18)
+        Other.Text = TextBox1.Lines(1) & vbCrLf & vbCrLf & TextBox1.Lines(23) & vbCrLf & vbCrLf & TextBox1.Lines(7) & vbCrLf & vbCrLf & TextBox1.Lines(9) & vbCrLf & vbCrLf & TextBox1.Lines(11) & vbCrLf & vbCrLf & TextBox1.Lines(13) & vbCrLf & vbCrLf & TextBox1.Lines(15)
 
         For Each item In GetInstalledApps()
             ' Entries without an UninstallString are skipped, but DisplayName can still be
